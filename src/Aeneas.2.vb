@@ -1,0 +1,384 @@
+Partial Public Class Aeneas
+    Inherits System.Windows.Forms.Form
+
+    Private avrupasayac As Integer
+    Private a() As Object
+    Private b() As Object
+    Private d() As Object
+    Private h() As Object
+    Public rastfor2 As Object
+
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents ProgressBar2 As System.Windows.Forms.ProgressBar
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox2 As System.Windows.Forms.ComboBox
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents dogrukayip As System.Windows.Forms.Label
+    Friend WithEvents LabelPuan As System.Windows.Forms.Label
+    Friend WithEvents sure As System.Windows.Forms.Label
+    Friend WithEvents soruno As System.Windows.Forms.Label
+    Friend WithEvents LabelSoru As System.Windows.Forms.Label
+    Friend WithEvents RadioButton4 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents rekor As System.Windows.Forms.Label
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents kumsaatiresim As System.Windows.Forms.PictureBox
+    Friend WithEvents merhabaavrupa As System.Windows.Forms.PictureBox
+    Friend WithEvents tick As System.Windows.Forms.PictureBox
+    Friend WithEvents tema As System.Windows.Forms.CheckBox
+    Friend WithEvents aeneaslogoing As System.Windows.Forms.PictureBox
+    Friend WithEvents aeneastrlogo As System.Windows.Forms.PictureBox
+    Friend WithEvents tick4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim ep3, ep4x As String
+        ProgressBar1.Value = 0
+        Dim say As Integer = 0
+        Dim aranan As Object
+
+        ep3 = LCase(ComboBox1.Text)
+
+        ' Dotless ı is folded to i, so input typed either way compares the same against a.
+        ep4x = Replace(ep3, "ı", "i")
+        aranan = Trim(ep4x)
+
+        ' say stops advancing at the first match, so afterwards it holds the match index and later
+        ' passes only repeat the same assignment. a and b need at least 9223 entries.
+        For ac As Integer = 1 To 9223
+            If aranan = a(say) Then
+                TextBox1.Text = b(say)
+            Else
+                say = say + 1
+
+            End If
+        Next
+        If say = 9223 Then
+            TextBox1.Text = "KAYIT BULUNAMADI!"
+        End If
+
+        ProgressBar1.Minimum = 0
+        ProgressBar1.Maximum = 100
+        ' Shows how far into the list the match sits: a match at index 4611 gives 50, and with no
+        ' match say is 9223 and the bar reads 100.
+        ProgressBar1.Value = (say / 9223) * 100
+    End Sub
+
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.ComboBox1.Text = String.Empty
+        Me.TextBox1.Text = String.Empty
+        ProgressBar1.Value = 0
+    End Sub
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+
+        Dim ep3, ep4 As String
+        ProgressBar2.Value = 0
+        Dim say As Integer = 0
+        ep3 = LCase(ComboBox2.Text)
+
+        ep4 = Trim(ep3)
+
+        ' Same scan as Button1 but over d and h, which need at least 8536 entries. No ı folding is
+        ' done here.
+        For ac As Integer = 1 To 8536
+            If ep4 = d(say) Then
+                TextBox2.Text = h(say)
+            Else
+                say = say + 1
+
+            End If
+
+        Next
+        If say = 8536 Then
+            TextBox2.Text = "KAYIT BULUNAMADI!"
+        End If
+
+        ProgressBar2.Minimum = 0
+        ProgressBar2.Maximum = 100
+        ProgressBar2.Value = (say / 8536) * 100
+
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        Me.ComboBox2.Text = String.Empty
+        Me.TextBox2.Text = String.Empty
+        ProgressBar2.Value = 0
+    End Sub
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        Dim sayi1, sayi2 As Integer
+        Dim rastgeleatama1 As New Random 'yeni nesnemiz
+        ' The upper bound is exclusive, so indices 2 to 9222 are drawn and entries 0 and 1 never
+        ' appear.
+        sayi1 = rastgeleatama1.Next(2, 9223)
+        Label1.Text = a(sayi1)
+
+        sayi2 = Label1.Text.Length
+        If Label1.Text.Length > 55 Then
+            Label1.Text = LSet(Label1.Text, 55) & "..."
+        End If
+        TextBox3.Text = b(sayi1)
+
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        Dim ttt As Integer = 50
+        Dim sayi1, b1, b2, b3, b4 As Integer
+
+        LabelPuan.ForeColor = System.Drawing.Color.Red
+        RadioButton1.Enabled = True
+        RadioButton2.Enabled = True
+        RadioButton3.Enabled = True
+        RadioButton4.Enabled = True
+        tick.Visible = False
+        kumsaatiresim.Visible = False
+        Timer1.Enabled = True
+        Timer1.Interval = 1000
+        soruno.ForeColor = System.Drawing.Color.Blue
+        sure.ForeColor = System.Drawing.Color.Blue
+        ' Each question gets 15 one-second ticks of Timer1.
+        sure.Text = 15
+
+        Dim rastgeleatama3 As New Random 'yeni nesnemiz
+        ' The four rows are dealt as one of four fixed orders, so the correct answer does not stay
+        ' in one place.
+        Dim itemvalues() As Integer = {40, 60, 80, 100}
+        Dim valuestr As Integer = itemvalues(rastgeleatama3.Next(0, itemvalues.Length))
+        Dim value As Object
+        Dim value3 As Object
+        Dim value4 As Object
+
+        If valuestr = 40 Then
+            value = 40
+            ' rastfor2 always holds the row of RadioButton2, which carries the correct answer, and
+            ' Timer1_Tick uses it to place the tick on timeout.
+            rastfor2 = 60
+            value3 = 80
+            value4 = 100
+        ElseIf valuestr = 60 Then
+            value = 60
+            rastfor2 = 100
+            value3 = 40
+            value4 = 80
+        ElseIf valuestr = 80 Then
+            value = 80
+            rastfor2 = 40
+            value3 = 100
+            value4 = 60
+        ElseIf valuestr = 100 Then
+            value = 100
+            rastfor2 = 80
+            value3 = 60
+            value4 = 40
+        Else
+            value = 100
+            rastfor2 = 80
+            value3 = 60
+            value4 = 40
+        End If
+        RadioButton1.Location = New Point(38, value)
+        RadioButton2.Location = New Point(38, rastfor2)
+        RadioButton3.Location = New Point(38, value3)
+        RadioButton4.Location = New Point(38, value4)
+
+        ' On the first question the score starts at 1. Text comparisons and + here and below are
+        ' numeric because the other operand is a number.
+        If soruno.Text < 2 Then
+            LabelPuan.Text = 1
+        End If
+
+        Dim sayi03 As New Random
+        Dim sayia As Object = New Random
+        Dim sayir As Object = New Random
+        Dim sayiy As Object = New Random
+        Dim sayit As Object = New Random
+        ' Each distractor comes from a range with a higher lower bound. A clash with an earlier
+        ' pick is redrawn once from a narrower range.
+        sayi1 = sayi03.Next(2, 9223)
+        Randomize()
+        b1 = sayia.Next(100, 9223)
+        b2 = sayir.Next(200, 9223)
+        If b2 = b1 Then
+            b2 = sayir.Next(250, 9223)
+        End If
+        b3 = sayiy.Next(300, 9223)
+        If b3 = b1 Then
+            b3 = sayir.Next(350, 9223)
+        End If
+        If b3 = b2 Then
+            b3 = sayir.Next(360, 9223)
+        End If
+        b4 = sayit.Next(400, 9223)
+        If b4 = b1 Then
+            b4 = sayir.Next(450, 9223)
+        End If
+        If b4 = b2 Then
+            b4 = sayir.Next(475, 9223)
+        End If
+        If b4 = b3 Then
+            b4 = sayir.Next(500, 9223)
+        End If
+
+        LabelSoru.Text = a(sayi1)
+        If LabelSoru.Text.Length > 75 Then
+            LabelSoru.Text = LSet(LabelSoru.Text, 75) & "..."
+        End If
+
+        RadioButton1.Text = b(b1)
+        If RadioButton1.Text.Length > 90 Then
+            RadioButton1.Text = LSet(RadioButton1.Text, 90) & "..."
+        End If
+
+        RadioButton2.Text = b(sayi1)
+        If RadioButton2.Text.Length > 90 Then
+            RadioButton2.Text = LSet(RadioButton2.Text, 90) & "..."
+        End If
+
+        RadioButton3.Text = b(b3)
+        If RadioButton3.Text.Length > 90 Then
+            RadioButton3.Text = LSet(RadioButton3.Text, 90) & "..."
+        End If
+        RadioButton4.Text = b(b4)
+        If RadioButton4.Text.Length > 90 Then
+            RadioButton4.Text = LSet(RadioButton4.Text, 90) & "..."
+        End If
+
+
+        ' The click grades the choice made on the previous question, after the next question is
+        ' already drawn. A correct answer adds 50 times the new question number, so going from
+        ' question 3 to 4 adds 200.
+        If RadioButton2.Checked Then
+            Timer2.Stop()
+            soruno.Text = soruno.Text + 1
+            LabelPuan.Text = LabelPuan.Text + (ttt * soruno.Text)
+            Timer2.Enabled = True
+            Timer2.Interval = 1000
+            Timer2.Start()
+            tick4.Visible = True
+            dogrukayip.ForeColor = System.Drawing.Color.Green
+            dogrukayip.Text = "  Doğru!"
+        Else
+            LabelPuan.Text = 1
+            soruno.Text = 1
+            dogrukayip.ForeColor = System.Drawing.Color.Red
+            dogrukayip.Text = "  Başla!"
+            tick4.Visible = False
+        End If
+
+        ' With nothing picked, the next click takes the Else branch and resets the score and
+        ' question count to 1.
+        RadioButton1.Checked = False
+        RadioButton2.Checked = False
+        RadioButton3.Checked = False
+        RadioButton4.Checked = False
+
+        If LabelPuan.Text > 200201 Then
+            rekor.ForeColor = System.Drawing.Color.Blue
+            ' Both operands are strings here, so + concatenates rather than adds.
+            rekor.Text = LabelPuan.Text + " Skorunuz AB-ALL grubuna gönderilmiştir!:)"
+        End If
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        sure.Text = CInt(sure.Text) - 1
+        ' The hourglass shows for the last five seconds, 5 down to 1.
+        If sure.Text < 6 Then
+            kumsaatiresim.Visible = True
+
+        End If
+        ' Time-out resets score and count to 1, marks the correct row, and disables the choices
+        ' until Button6 enables them again.
+        If sure.Text = 0 Then
+            sure.Text = 0
+            LabelPuan.Text = 1
+            soruno.Text = 1
+            dogrukayip.ForeColor = System.Drawing.Color.Red
+            dogrukayip.Text = "Süre Bitti!"
+            tick.Location = New Point(18, rastfor2)
+            tick.Visible = True
+            Timer1.Enabled = False
+            tick4.Visible = False
+            kumsaatiresim.Visible = False
+            RadioButton1.Checked = False
+            RadioButton2.Checked = False
+            RadioButton3.Checked = False
+            RadioButton4.Checked = False
+            RadioButton1.Enabled = False
+            RadioButton2.Enabled = False
+
+            RadioButton3.Enabled = False
+            RadioButton4.Enabled = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Hides the correct-answer mark on the first tick, about a second after Button6 shows it.
+    ''' </summary>
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
+        tick4.Visible = False
+
+    End Sub
+
+    Private Sub tema_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tema.CheckedChanged
+        If tema.Checked = False Then
+            Me.TabPage1.BackgroundImage = Nothing
+            TabPage2.BackgroundImage = Nothing
+            Me.TabPage3.BackgroundImage = Nothing
+            Me.TabPage5.BackgroundImage = Nothing
+            Label1.ForeColor = System.Drawing.Color.DarkOrange
+            Label8.ForeColor = System.Drawing.Color.Black
+            Label9.ForeColor = System.Drawing.Color.Black
+            aeneaslogoing.Visible = True
+            aeneastrlogo.Visible = True
+            BackColor = System.Drawing.Color.White
+            TabPage1.BackColor = System.Drawing.Color.White
+            TabPage1.BackColor = System.Drawing.Color.White
+            TabPage2.BackColor = System.Drawing.Color.White
+            TabPage3.BackColor = System.Drawing.Color.White
+            TabPage4.BackColor = System.Drawing.Color.White
+            TabPage5.BackColor = System.Drawing.Color.White
+        End If
+        If tema.Checked = True Then
+            Me.TabPage1.BackgroundImage = My.Resources.abtsING
+            Me.TabPage2.BackgroundImage = My.Resources.abtsTR
+            Me.TabPage3.BackgroundImage = My.Resources.tr585
+            Me.TabPage5.BackgroundImage = My.Resources.eu3
+            Label1.ForeColor = System.Drawing.Color.White
+            Label8.ForeColor = System.Drawing.Color.White
+            Label9.ForeColor = System.Drawing.Color.White
+            aeneaslogoing.Visible = False
+            aeneastrlogo.Visible = False
+            BackColor = System.Drawing.Color.White
+            TabPage1.BackColor = System.Drawing.Color.Transparent
+            TabPage2.BackColor = System.Drawing.Color.Transparent
+            TabPage3.BackColor = System.Drawing.Color.Transparent
+            ' TabPage4 stays white and gets no background image in either theme.
+            TabPage4.BackColor = System.Drawing.Color.White
+            TabPage5.BackColor = System.Drawing.Color.Transparent
+
+        End If
+    End Sub
+
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        avrupasayac = avrupasayac + 1
+
+        ' merhabaavrupa appears on the 40th click and stays, since the counter is never reset.
+        If avrupasayac > 39 Then
+            merhabaavrupa.Visible = True
+        End If
+
+
+    End Sub
+End Class
