@@ -43,6 +43,26 @@ Partial Public Class Aeneas
     Friend WithEvents tick4 As System.Windows.Forms.PictureBox
     Friend WithEvents Timer2 As System.Windows.Forms.Timer
 
+    Private Sub Aeneas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        TerimYukle("ingilizce.txt", a, b, ComboBox1)
+        TerimYukle("turkce.txt", d, h, ComboBox2)
+    End Sub
+
+    ' Each line of a term file is a term, a tab and its explanation.
+    Private Sub TerimYukle(ByVal dosya As String, ByRef terimler() As Object, ByRef aciklamalar() As Object, ByVal kutu As System.Windows.Forms.ComboBox)
+        Dim satirlar() As String = System.IO.File.ReadAllLines(System.IO.Path.Combine(My.Application.Info.DirectoryPath, dosya))
+        ReDim terimler(satirlar.Length - 1)
+        ReDim aciklamalar(satirlar.Length - 1)
+        Dim oneriler As New System.Windows.Forms.AutoCompleteStringCollection
+        For i As Integer = 0 To satirlar.Length - 1
+            Dim parca() As String = Split(satirlar(i), vbTab)
+            terimler(i) = parca(0)
+            aciklamalar(i) = parca(1)
+            oneriler.Add(parca(0))
+        Next
+        kutu.AutoCompleteCustomSource = oneriler
+    End Sub
+
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim ep3, ep4x As String
         ProgressBar1.Value = 0
@@ -56,8 +76,8 @@ Partial Public Class Aeneas
         aranan = Trim(ep4x)
 
         ' say stops advancing at the first match, so afterwards it holds the match index and later
-        ' passes only repeat the same assignment. a and b need at least 9223 entries.
-        For ac As Integer = 1 To 9223
+        ' passes only repeat the same assignment.
+        For ac As Integer = 1 To a.Length
             If aranan = a(say) Then
                 TextBox1.Text = b(say)
             Else
@@ -65,15 +85,15 @@ Partial Public Class Aeneas
 
             End If
         Next
-        If say = 9223 Then
+        If say = a.Length Then
             TextBox1.Text = "KAYIT BULUNAMADI!"
         End If
 
         ProgressBar1.Minimum = 0
         ProgressBar1.Maximum = 100
-        ' Shows how far into the list the match sits: a match at index 4611 gives 50, and with no
-        ' match say is 9223 and the bar reads 100.
-        ProgressBar1.Value = (say / 9223) * 100
+        ' Shows how far into the list the match sits: a match halfway down gives 50, and with no
+        ' match say is a.Length and the bar reads 100.
+        ProgressBar1.Value = (say / a.Length) * 100
     End Sub
 
 
@@ -91,9 +111,9 @@ Partial Public Class Aeneas
 
         ep4 = Trim(ep3)
 
-        ' Same scan as Button1 but over d and h, which need at least 8536 entries. No ı folding is
+        ' Same scan as Button1 but over d and h. No ı folding is
         ' done here.
-        For ac As Integer = 1 To 8536
+        For ac As Integer = 1 To d.Length
             If ep4 = d(say) Then
                 TextBox2.Text = h(say)
             Else
@@ -102,13 +122,13 @@ Partial Public Class Aeneas
             End If
 
         Next
-        If say = 8536 Then
+        If say = d.Length Then
             TextBox2.Text = "KAYIT BULUNAMADI!"
         End If
 
         ProgressBar2.Minimum = 0
         ProgressBar2.Maximum = 100
-        ProgressBar2.Value = (say / 8536) * 100
+        ProgressBar2.Value = (say / d.Length) * 100
 
     End Sub
 
@@ -120,9 +140,9 @@ Partial Public Class Aeneas
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Dim sayi1, sayi2 As Integer
         Dim rastgeleatama1 As New Random 'yeni nesnemiz
-        ' The upper bound is exclusive, so indices 2 to 9222 are drawn and entries 0 and 1 never
+        ' The upper bound is exclusive, so indices 2 to a.Length - 1 are drawn and entries 0 and 1 never
         ' appear.
-        sayi1 = rastgeleatama1.Next(2, 9223)
+        sayi1 = rastgeleatama1.Next(2, a.Length)
         Label1.Text = a(sayi1)
 
         sayi2 = Label1.Text.Length
@@ -206,29 +226,29 @@ Partial Public Class Aeneas
         Dim sayit As Object = New Random
         ' Each distractor comes from a range with a higher lower bound. A clash with an earlier
         ' pick is redrawn once from a narrower range.
-        sayi1 = sayi03.Next(2, 9223)
+        sayi1 = sayi03.Next(2, a.Length)
         Randomize()
-        b1 = sayia.Next(100, 9223)
-        b2 = sayir.Next(200, 9223)
+        b1 = sayia.Next(100, a.Length)
+        b2 = sayir.Next(200, a.Length)
         If b2 = b1 Then
-            b2 = sayir.Next(250, 9223)
+            b2 = sayir.Next(250, a.Length)
         End If
-        b3 = sayiy.Next(300, 9223)
+        b3 = sayiy.Next(300, a.Length)
         If b3 = b1 Then
-            b3 = sayir.Next(350, 9223)
+            b3 = sayir.Next(350, a.Length)
         End If
         If b3 = b2 Then
-            b3 = sayir.Next(360, 9223)
+            b3 = sayir.Next(360, a.Length)
         End If
-        b4 = sayit.Next(400, 9223)
+        b4 = sayit.Next(400, a.Length)
         If b4 = b1 Then
-            b4 = sayir.Next(450, 9223)
+            b4 = sayir.Next(450, a.Length)
         End If
         If b4 = b2 Then
-            b4 = sayir.Next(475, 9223)
+            b4 = sayir.Next(475, a.Length)
         End If
         If b4 = b3 Then
-            b4 = sayir.Next(500, 9223)
+            b4 = sayir.Next(500, a.Length)
         End If
 
         LabelSoru.Text = a(sayi1)
