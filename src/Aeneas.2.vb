@@ -219,16 +219,20 @@ Partial Public Class Aeneas
             LabelPuan.Text = 1
         End If
 
-        Dim sayi03 As New Random
-        Dim sayia As Object = New Random
-        Dim sayir As Object = New Random
-        Dim sayiy As Object = New Random
-        Dim sayit As Object = New Random
+        Dim sayi03 As Random = rastgeleatama3
+        Dim sayia As Object = sayi03
+        Dim sayir As Object = sayi03
+        Dim sayiy As Object = sayi03
+        Dim sayit As Object = sayi03
+        ' All picks come from one generator, as generators made in the same instant share a seed.
         ' Each distractor comes from a range with a higher lower bound. A clash with an earlier
-        ' pick is redrawn once from a narrower range.
+        ' pick is redrawn once from a narrower range; one with the answer is drawn until it differs.
         sayi1 = sayi03.Next(2, a.Length)
         Randomize()
         b1 = sayia.Next(100, a.Length)
+        Do While b1 = sayi1
+            b1 = sayia.Next(100, a.Length)
+        Loop
         b2 = sayir.Next(200, a.Length)
         If b2 = b1 Then
             b2 = sayir.Next(250, a.Length)
@@ -240,6 +244,9 @@ Partial Public Class Aeneas
         If b3 = b2 Then
             b3 = sayir.Next(360, a.Length)
         End If
+        Do While b3 = sayi1
+            b3 = sayiy.Next(300, a.Length)
+        Loop
         b4 = sayit.Next(400, a.Length)
         If b4 = b1 Then
             b4 = sayir.Next(450, a.Length)
@@ -250,6 +257,9 @@ Partial Public Class Aeneas
         If b4 = b3 Then
             b4 = sayir.Next(500, a.Length)
         End If
+        Do While b4 = sayi1
+            b4 = sayit.Next(400, a.Length)
+        Loop
 
         LabelSoru.Text = a(sayi1)
         If LabelSoru.Text.Length > 75 Then
