@@ -2,10 +2,10 @@ Partial Public Class Aeneas
     Inherits System.Windows.Forms.Form
 
     Private avrupasayac As Integer
-    Private a() As Object
-    Private b() As Object
-    Private d() As Object
-    Private h() As Object
+    Private ingilizceTerimler() As Object
+    Private ingilizceAciklamalar() As Object
+    Private turkceTerimler() As Object
+    Private turkceAciklamalar() As Object
     Public rastfor2 As Object
 
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
@@ -44,8 +44,8 @@ Partial Public Class Aeneas
     Friend WithEvents Timer2 As System.Windows.Forms.Timer
 
     Private Sub Aeneas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        TerimYukle("ingilizce.txt", a, b, ComboBox1)
-        TerimYukle("turkce.txt", d, h, ComboBox2)
+        TerimYukle("ingilizce.txt", ingilizceTerimler, ingilizceAciklamalar, ComboBox1)
+        TerimYukle("turkce.txt", turkceTerimler, turkceAciklamalar, ComboBox2)
     End Sub
 
     ' Each line of a term file is a term, a tab and its explanation.
@@ -71,29 +71,30 @@ Partial Public Class Aeneas
 
         ep3 = LCase(ComboBox1.Text)
 
-        ' Dotless ı is folded to i, so input typed either way compares the same against a.
+        ' Dotless ı is folded to i, so input typed either way compares the same against
+        ' ingilizceTerimler.
         ep4x = Replace(ep3, "ı", "i")
         aranan = Trim(ep4x)
 
         ' say stops advancing at the first match, so afterwards it holds the match index and later
         ' passes only repeat the same assignment.
-        For ac As Integer = 1 To a.Length
-            If aranan = a(say) Then
-                TextBox1.Text = b(say)
+        For ac As Integer = 1 To ingilizceTerimler.Length
+            If aranan = ingilizceTerimler(say) Then
+                TextBox1.Text = ingilizceAciklamalar(say)
             Else
                 say = say + 1
 
             End If
         Next
-        If say = a.Length Then
+        If say = ingilizceTerimler.Length Then
             TextBox1.Text = "KAYIT BULUNAMADI!"
         End If
 
         ProgressBar1.Minimum = 0
         ProgressBar1.Maximum = 100
         ' Shows how far into the list the match sits: a match halfway down gives 50, and with no
-        ' match say is a.Length and the bar reads 100.
-        ProgressBar1.Value = (say / a.Length) * 100
+        ' match say is ingilizceTerimler.Length and the bar reads 100.
+        ProgressBar1.Value = (say / ingilizceTerimler.Length) * 100
     End Sub
 
 
@@ -111,24 +112,24 @@ Partial Public Class Aeneas
 
         ep4 = Trim(ep3)
 
-        ' Same scan as Button1 but over d and h. No ı folding is
+        ' Same scan as Button1 but over turkceTerimler and turkceAciklamalar. No ı folding is
         ' done here.
-        For ac As Integer = 1 To d.Length
-            If ep4 = d(say) Then
-                TextBox2.Text = h(say)
+        For ac As Integer = 1 To turkceTerimler.Length
+            If ep4 = turkceTerimler(say) Then
+                TextBox2.Text = turkceAciklamalar(say)
             Else
                 say = say + 1
 
             End If
 
         Next
-        If say = d.Length Then
+        If say = turkceTerimler.Length Then
             TextBox2.Text = "KAYIT BULUNAMADI!"
         End If
 
         ProgressBar2.Minimum = 0
         ProgressBar2.Maximum = 100
-        ProgressBar2.Value = (say / d.Length) * 100
+        ProgressBar2.Value = (say / turkceTerimler.Length) * 100
 
     End Sub
 
@@ -140,16 +141,16 @@ Partial Public Class Aeneas
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Dim sayi1, sayi2 As Integer
         Dim rastgeleatama1 As New Random 'yeni nesnemiz
-        ' The upper bound is exclusive, so indices 2 to a.Length - 1 are drawn and entries 0 and 1 never
-        ' appear.
-        sayi1 = rastgeleatama1.Next(2, a.Length)
-        Label1.Text = a(sayi1)
+        ' The upper bound is exclusive, so indices 2 to ingilizceTerimler.Length - 1 are drawn and
+        ' entries 0 and 1 never appear.
+        sayi1 = rastgeleatama1.Next(2, ingilizceTerimler.Length)
+        Label1.Text = ingilizceTerimler(sayi1)
 
         sayi2 = Label1.Text.Length
         If Label1.Text.Length > 55 Then
             Label1.Text = LSet(Label1.Text, 55) & "..."
         End If
-        TextBox3.Text = b(sayi1)
+        TextBox3.Text = ingilizceAciklamalar(sayi1)
 
     End Sub
 
@@ -227,60 +228,60 @@ Partial Public Class Aeneas
         ' All picks come from one generator, as generators made in the same instant share a seed.
         ' Each distractor comes from a range with a higher lower bound. A clash with an earlier
         ' pick is redrawn once from a narrower range; one with the answer is drawn until it differs.
-        sayi1 = sayi03.Next(2, a.Length)
+        sayi1 = sayi03.Next(2, ingilizceTerimler.Length)
         Randomize()
-        b1 = sayia.Next(100, a.Length)
+        b1 = sayia.Next(100, ingilizceTerimler.Length)
         Do While b1 = sayi1
-            b1 = sayia.Next(100, a.Length)
+            b1 = sayia.Next(100, ingilizceTerimler.Length)
         Loop
-        b2 = sayir.Next(200, a.Length)
+        b2 = sayir.Next(200, ingilizceTerimler.Length)
         If b2 = b1 Then
-            b2 = sayir.Next(250, a.Length)
+            b2 = sayir.Next(250, ingilizceTerimler.Length)
         End If
-        b3 = sayiy.Next(300, a.Length)
+        b3 = sayiy.Next(300, ingilizceTerimler.Length)
         If b3 = b1 Then
-            b3 = sayir.Next(350, a.Length)
+            b3 = sayir.Next(350, ingilizceTerimler.Length)
         End If
         If b3 = b2 Then
-            b3 = sayir.Next(360, a.Length)
+            b3 = sayir.Next(360, ingilizceTerimler.Length)
         End If
         Do While b3 = sayi1
-            b3 = sayiy.Next(300, a.Length)
+            b3 = sayiy.Next(300, ingilizceTerimler.Length)
         Loop
-        b4 = sayit.Next(400, a.Length)
+        b4 = sayit.Next(400, ingilizceTerimler.Length)
         If b4 = b1 Then
-            b4 = sayir.Next(450, a.Length)
+            b4 = sayir.Next(450, ingilizceTerimler.Length)
         End If
         If b4 = b2 Then
-            b4 = sayir.Next(475, a.Length)
+            b4 = sayir.Next(475, ingilizceTerimler.Length)
         End If
         If b4 = b3 Then
-            b4 = sayir.Next(500, a.Length)
+            b4 = sayir.Next(500, ingilizceTerimler.Length)
         End If
         Do While b4 = sayi1
-            b4 = sayit.Next(400, a.Length)
+            b4 = sayit.Next(400, ingilizceTerimler.Length)
         Loop
 
-        LabelSoru.Text = a(sayi1)
+        LabelSoru.Text = ingilizceTerimler(sayi1)
         If LabelSoru.Text.Length > 75 Then
             LabelSoru.Text = LSet(LabelSoru.Text, 75) & "..."
         End If
 
-        RadioButton1.Text = b(b1)
+        RadioButton1.Text = ingilizceAciklamalar(b1)
         If RadioButton1.Text.Length > 90 Then
             RadioButton1.Text = LSet(RadioButton1.Text, 90) & "..."
         End If
 
-        RadioButton2.Text = b(sayi1)
+        RadioButton2.Text = ingilizceAciklamalar(sayi1)
         If RadioButton2.Text.Length > 90 Then
             RadioButton2.Text = LSet(RadioButton2.Text, 90) & "..."
         End If
 
-        RadioButton3.Text = b(b3)
+        RadioButton3.Text = ingilizceAciklamalar(b3)
         If RadioButton3.Text.Length > 90 Then
             RadioButton3.Text = LSet(RadioButton3.Text, 90) & "..."
         End If
-        RadioButton4.Text = b(b4)
+        RadioButton4.Text = ingilizceAciklamalar(b4)
         If RadioButton4.Text.Length > 90 Then
             RadioButton4.Text = LSet(RadioButton4.Text, 90) & "..."
         End If
