@@ -64,17 +64,13 @@ Partial Public Class Aeneas
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim ep3, ep4x As String
         ProgressBar1.Value = 0
         Dim say As Integer = 0
         Dim aranan As Object
 
-        ep3 = LCase(ComboBox1.Text)
-
         ' Dotless ı is folded to i, so input typed either way compares the same against
         ' ingilizceTerimler.
-        ep4x = Replace(ep3, "ı", "i")
-        aranan = Trim(ep4x)
+        aranan = Trim(Replace(LCase(ComboBox1.Text), "ı", "i"))
 
         ' say stops advancing at the first match, so afterwards it holds the match index and later
         ' passes only repeat the same assignment.
@@ -105,17 +101,14 @@ Partial Public Class Aeneas
     End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
-        Dim ep3, ep4 As String
         ProgressBar2.Value = 0
         Dim say As Integer = 0
-        ep3 = LCase(ComboBox2.Text)
-
-        ep4 = Trim(ep3)
+        Dim aranan As String = Trim(LCase(ComboBox2.Text))
 
         ' Same scan as Button1 but over turkceTerimler and turkceAciklamalar. No ı folding is
         ' done here.
         For ac As Integer = 1 To turkceTerimler.Length
-            If ep4 = turkceTerimler(say) Then
+            If aranan = turkceTerimler(say) Then
                 TextBox2.Text = turkceAciklamalar(say)
             Else
                 say = say + 1
@@ -139,14 +132,13 @@ Partial Public Class Aeneas
         ProgressBar2.Value = 0
     End Sub
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        Dim sayi1, sayi2 As Integer
+        Dim sayi1 As Integer
         Dim rastgeleatama1 As New Random 'yeni nesnemiz
         ' The upper bound is exclusive, so indices 2 to ingilizceTerimler.Length - 1 are drawn and
         ' entries 0 and 1 never appear.
         sayi1 = rastgeleatama1.Next(2, ingilizceTerimler.Length)
         Label1.Text = ingilizceTerimler(sayi1)
 
-        sayi2 = Label1.Text.Length
         If Label1.Text.Length > 55 Then
             Label1.Text = LSet(Label1.Text, 55) & "..."
         End If
