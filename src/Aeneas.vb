@@ -212,46 +212,41 @@ Partial Public Class Aeneas
             LabelPuan.Text = 1
         End If
 
-        Dim sayi03 As Random = rastgeleatama3
-        Dim sayia As Object = sayi03
-        Dim sayir As Object = sayi03
-        Dim sayiy As Object = sayi03
-        Dim sayit As Object = sayi03
         ' All picks come from one generator, as generators made in the same instant share a seed.
         ' Each distractor comes from a range with a higher lower bound. A clash with an earlier
         ' pick is redrawn once from a narrower range; one with the answer is drawn until it differs.
-        sayi1 = sayi03.Next(2, ingilizceTerimler.Length)
+        sayi1 = rastgeleatama3.Next(2, ingilizceTerimler.Length)
         Randomize()
-        b1 = sayia.Next(100, ingilizceTerimler.Length)
+        b1 = rastgeleatama3.Next(100, ingilizceTerimler.Length)
         Do While b1 = sayi1
-            b1 = sayia.Next(100, ingilizceTerimler.Length)
+            b1 = rastgeleatama3.Next(100, ingilizceTerimler.Length)
         Loop
-        b2 = sayir.Next(200, ingilizceTerimler.Length)
+        b2 = rastgeleatama3.Next(200, ingilizceTerimler.Length)
         If b2 = b1 Then
-            b2 = sayir.Next(250, ingilizceTerimler.Length)
+            b2 = rastgeleatama3.Next(250, ingilizceTerimler.Length)
         End If
-        b3 = sayiy.Next(300, ingilizceTerimler.Length)
+        b3 = rastgeleatama3.Next(300, ingilizceTerimler.Length)
         If b3 = b1 Then
-            b3 = sayir.Next(350, ingilizceTerimler.Length)
+            b3 = rastgeleatama3.Next(350, ingilizceTerimler.Length)
         End If
         If b3 = b2 Then
-            b3 = sayir.Next(360, ingilizceTerimler.Length)
+            b3 = rastgeleatama3.Next(360, ingilizceTerimler.Length)
         End If
         Do While b3 = sayi1
-            b3 = sayiy.Next(300, ingilizceTerimler.Length)
+            b3 = rastgeleatama3.Next(300, ingilizceTerimler.Length)
         Loop
-        b4 = sayit.Next(400, ingilizceTerimler.Length)
+        b4 = rastgeleatama3.Next(400, ingilizceTerimler.Length)
         If b4 = b1 Then
-            b4 = sayir.Next(450, ingilizceTerimler.Length)
+            b4 = rastgeleatama3.Next(450, ingilizceTerimler.Length)
         End If
         If b4 = b2 Then
-            b4 = sayir.Next(475, ingilizceTerimler.Length)
+            b4 = rastgeleatama3.Next(475, ingilizceTerimler.Length)
         End If
         If b4 = b3 Then
-            b4 = sayir.Next(500, ingilizceTerimler.Length)
+            b4 = rastgeleatama3.Next(500, ingilizceTerimler.Length)
         End If
         Do While b4 = sayi1
-            b4 = sayit.Next(400, ingilizceTerimler.Length)
+            b4 = rastgeleatama3.Next(400, ingilizceTerimler.Length)
         Loop
 
         LabelSoru.Text = ingilizceTerimler(sayi1)
