@@ -147,7 +147,7 @@ Partial Public Class Aeneas
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        Dim ttt As Integer = 50
+        Dim puanKatsayisi As Integer = 50
         Dim sayi1, b1, b2, b3, b4 As Integer
 
         LabelPuan.ForeColor = System.Drawing.Color.Red
@@ -280,7 +280,7 @@ Partial Public Class Aeneas
         If RadioButton2.Checked Then
             Timer2.Stop()
             soruno.Text = soruno.Text + 1
-            LabelPuan.Text = LabelPuan.Text + (ttt * soruno.Text)
+            LabelPuan.Text = LabelPuan.Text + (puanKatsayisi * soruno.Text)
             Timer2.Enabled = True
             Timer2.Interval = 1000
             Timer2.Start()
