@@ -6,7 +6,7 @@ Partial Public Class Aeneas
     Private ingilizceAciklamalar() As Object
     Private turkceTerimler() As Object
     Private turkceAciklamalar() As Object
-    Public rastfor2 As Object
+    Public dogruKonum As Object
 
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
@@ -167,44 +167,44 @@ Partial Public Class Aeneas
         Dim rastgeleatama3 As New Random 'yeni nesnemiz
         ' The four rows are dealt as one of four fixed orders, so the correct answer does not stay
         ' in one place.
-        Dim itemvalues() As Integer = {40, 60, 80, 100}
-        Dim valuestr As Integer = itemvalues(rastgeleatama3.Next(0, itemvalues.Length))
-        Dim value As Object
-        Dim value3 As Object
-        Dim value4 As Object
+        Dim konumlar() As Integer = {40, 60, 80, 100}
+        Dim cekilenKonum As Integer = konumlar(rastgeleatama3.Next(0, konumlar.Length))
+        Dim konum1 As Object
+        Dim konum3 As Object
+        Dim konum4 As Object
 
-        If valuestr = 40 Then
-            value = 40
-            ' rastfor2 always holds the row of RadioButton2, which carries the correct answer, and
+        If cekilenKonum = 40 Then
+            konum1 = 40
+            ' dogruKonum always holds the row of RadioButton2, which carries the correct answer, and
             ' Timer1_Tick uses it to place the tick on timeout.
-            rastfor2 = 60
-            value3 = 80
-            value4 = 100
-        ElseIf valuestr = 60 Then
-            value = 60
-            rastfor2 = 100
-            value3 = 40
-            value4 = 80
-        ElseIf valuestr = 80 Then
-            value = 80
-            rastfor2 = 40
-            value3 = 100
-            value4 = 60
-        ElseIf valuestr = 100 Then
-            value = 100
-            rastfor2 = 80
-            value3 = 60
-            value4 = 40
+            dogruKonum = 60
+            konum3 = 80
+            konum4 = 100
+        ElseIf cekilenKonum = 60 Then
+            konum1 = 60
+            dogruKonum = 100
+            konum3 = 40
+            konum4 = 80
+        ElseIf cekilenKonum = 80 Then
+            konum1 = 80
+            dogruKonum = 40
+            konum3 = 100
+            konum4 = 60
+        ElseIf cekilenKonum = 100 Then
+            konum1 = 100
+            dogruKonum = 80
+            konum3 = 60
+            konum4 = 40
         Else
-            value = 100
-            rastfor2 = 80
-            value3 = 60
-            value4 = 40
+            konum1 = 100
+            dogruKonum = 80
+            konum3 = 60
+            konum4 = 40
         End If
-        RadioButton1.Location = New Point(38, value)
-        RadioButton2.Location = New Point(38, rastfor2)
-        RadioButton3.Location = New Point(38, value3)
-        RadioButton4.Location = New Point(38, value4)
+        RadioButton1.Location = New Point(38, konum1)
+        RadioButton2.Location = New Point(38, dogruKonum)
+        RadioButton3.Location = New Point(38, konum3)
+        RadioButton4.Location = New Point(38, konum4)
 
         ' On the first question the score starts at 1. Text comparisons and + here and below are
         ' numeric because the other operand is a number.
@@ -324,7 +324,7 @@ Partial Public Class Aeneas
             soruno.Text = 1
             dogrukayip.ForeColor = System.Drawing.Color.Red
             dogrukayip.Text = "Süre Bitti!"
-            tick.Location = New Point(18, rastfor2)
+            tick.Location = New Point(18, dogruKonum)
             tick.Visible = True
             Timer1.Enabled = False
             tick4.Visible = False
