@@ -362,7 +362,6 @@ Partial Public Class Aeneas
             aeneastrlogo.Visible = True
             BackColor = System.Drawing.Color.White
             TabPage1.BackColor = System.Drawing.Color.White
-            TabPage1.BackColor = System.Drawing.Color.White
             TabPage2.BackColor = System.Drawing.Color.White
             TabPage3.BackColor = System.Drawing.Color.White
             TabPage4.BackColor = System.Drawing.Color.White
